@@ -60,7 +60,7 @@ Partial Class Form1
         Me.time.Font = New System.Drawing.Font("MS UI Gothic", 72.0!, System.Drawing.FontStyle.Bold)
         Me.time.ForeColor = System.Drawing.Color.Red
         Me.time.Location = New System.Drawing.Point(8, 72)
-        Me.time.Size = New System.Drawing.Size(192, 96)
+        Me.time.Size = New System.Drawing.Size(192, 120)
         Me.time.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Label4
@@ -138,6 +138,7 @@ Partial Class Form1
         Me.Controls.Add(Me.time)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
+        Me.ClientSize = New System.Drawing.Size(240, 272)
         Me.Menu = Me.MainMenu1
         Me.Text = "ラーメンタイマー　PocketPC Editon"
 
