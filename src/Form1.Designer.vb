@@ -130,6 +130,7 @@ Partial Class Form1
         '
         'Form1
         '
+        Me.ClientSize = New System.Drawing.Size(240, 272)
         Me.Controls.Add(Me.ct)
         Me.Controls.Add(Me.min)
         Me.Controls.Add(Me.Label5)
@@ -138,7 +139,6 @@ Partial Class Form1
         Me.Controls.Add(Me.time)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.ClientSize = New System.Drawing.Size(240, 272)
         Me.Menu = Me.MainMenu1
         Me.Text = "ラーメンタイマー　PocketPC Editon"
 
